@@ -26,6 +26,25 @@ Public Class ProductDownloaderForm
     Private _pnlHeaderBrush As LinearGradientBrush
     Private _pnlHeaderRect As Rectangle
 
+    Private Sub pnlHeader_Paint(ByVal sender As Object, ByVal e As PaintEventArgs)
+        PaintGradient(pnlHeader, e, _pnlHeaderBrush, _pnlHeaderRect, Color.White, Color.LightSteelBlue)
+    End Sub
+
+    Private Sub pnlBottom_Paint(ByVal sender As Object, ByVal e As PaintEventArgs)
+        PaintGradient(pnlBottom, e, _pnlBottomBrush, _pnlBottomRect, Color.LightSteelBlue, Color.White)
+    End Sub
+
+    ''' <summary>
+    ''' Fills a panel with a vertical gradient, making its brush anew when the panel's size changes.
+    ''' </summary>
+    Private Shared Sub PaintGradient(ByVal pnl As Panel, ByVal e As PaintEventArgs, ByRef brush As LinearGradientBrush, ByRef rect As Rectangle, ByVal topColor As Color, ByVal bottomColor As Color)
+        If brush Is Nothing OrElse rect <> pnl.ClientRectangle Then
+            rect = pnl.ClientRectangle
+            brush = New LinearGradientBrush(rect, topColor, bottomColor, LinearGradientMode.Vertical)
+        End If
+        e.Graphics.FillRectangle(brush, rect)
+    End Sub
+
     Private downloader As Engine
     Private _shouldRunAfterDownload As Boolean
     Private _filenameToSave As String
@@ -358,7 +377,6 @@ Public Class ProductDownloaderForm
         If InvokeRequired Then
             Invoke(New DCompleted(AddressOf CloseMe))
         Else
-            Hide()
             Me.Close()
         End If
     End Sub
@@ -455,7 +473,7 @@ Public Class ProductDownloaderForm
     Private Function CheckInternetConnection() As Boolean
         Dim objWebReq As WebRequest
         Dim objWebResp As WebResponse
-        Dim objUrl As New Uri("http://www.google.com/")
+        Dim objUrl As New Uri(ConfigurationManager.AppSettings("ConnectivityCheckAddress"))
         objWebReq = WebRequest.Create(objUrl)
         Try
             objWebResp = objWebReq.GetResponse
@@ -568,7 +586,7 @@ Public Class ProductDownloaderForm
         Dim freeBytesAvailableToCaller As ULong
         Dim totalNumberOfBytes As ULong = 0
         Dim totalNumberOfFreeBytes As ULong = 0
-        If NativeMethods.DiskFreeSpace(caller, freeBytesAvailableToCaller, totalNumberOfBytes, totalNumberOfFreeBytes) = 1 Then
+        If SafeNativeMethods.DiskFreeSpace(caller, freeBytesAvailableToCaller, totalNumberOfBytes, totalNumberOfFreeBytes) = 1 Then
 
             Return Math.Round(freeBytesAvailableToCaller / Math.Pow(1024, 2))
         End If
@@ -578,7 +596,12 @@ Public Class ProductDownloaderForm
 
     Private Sub CheckForFolderAccessPermission(ByVal folderPath As String, ByRef isReadPermissionAvailable As Boolean, ByRef isWritePermissionAvailable As Boolean)
         Try
-            Dim accessRules As AuthorizationRuleCollection = Directory.GetAccessControl(folderPath, AccessControlSections.Access).GetAccessRules(True, True, GetType(NTAccount))
+            Dim accessRules As New AuthorizationRuleCollection()
+            Try
+                accessRules = Directory.GetAccessControl(folderPath, AccessControlSections.Access).GetAccessRules(True, True, GetType(NTAccount))
+            Catch ex As PlatformNotSupportedException
+                ' No access rules can be read here (Mono): the read and write probes below decide.
+            End Try
 
             ' Configure variables to hold read and write access for this directory
             Dim readAllow As Boolean = False
@@ -648,7 +671,7 @@ Public Class ProductDownloaderForm
                     isWritePermissionAvailable = False
                 Catch ex As System.IO.IOException
                     isWritePermissionAvailable = False
-                Catch ex As Security.SecurityException
+                Catch ex As System.Security.SecurityException
                     isWritePermissionAvailable = False
                 Catch ex As ArgumentException
                     isWritePermissionAvailable = False
