@@ -427,6 +427,8 @@ Public Class ProductDownloaderForm
         _startDownload.Stop()
         Try
             downloader = New Engine(_linkToDownload, Path.GetDirectoryName(_filenameToSave), Path.GetFileName(_filenameToSave))
+            AddHandler downloader.DownloadComplete, AddressOf Completed
+            AddHandler downloader.Progress, AddressOf DownloadProgress
             downloader.SegmentValue = SegmentValue
         Catch ex As UnauthorizedAccessException
             ShowMessage(ex.Message)
@@ -437,8 +439,6 @@ Public Class ProductDownloaderForm
         Finally
             ToggleButttonStateForDownload(True)
         End Try
-        AddHandler downloader.DownloadComplete, AddressOf Completed
-        AddHandler downloader.Progress, AddressOf DownloadProgress
     End Sub
 
     Private Delegate Sub DShowMessage(ByVal content As String)
