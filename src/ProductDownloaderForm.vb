@@ -575,7 +575,7 @@ Public Class ProductDownloaderForm
         End If
 
         Dim availableDiskSpaceInMegaBytes As Integer = GetDiscFreeSpace(drive)
-        If availableDiskSpaceInMegaBytes <= 50 Then
+        If availableDiskSpaceInMegaBytes <> -1 AndAlso availableDiskSpaceInMegaBytes <= 50 Then
             Return _lowDiskSpaceDriveInfo & drive & " drive" & vbNewLine & _temporaryFolderLowDiskSpace
         End If
 

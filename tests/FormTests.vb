@@ -52,6 +52,27 @@ Public Class FormTests
     End Sub
 
     <Fact>
+    Public Sub ASetupMissingFromTheServerShowsAMessageAndClosesTheDialog()
+        Using downloader As New ProductDownloaderForm()
+            GetType(ProductDownloaderForm).GetMethod("DownloadProduct", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(downloader, {TestServer.Address & "MissingSetup.exe", Path.Combine(TestServer.NewFolder(), "MissingSetup.exe"), "Download", "Missing"})
+            downloader.Show()
+            Dim message As Form = Nothing
+            Dim closeMessage As EventHandler = Sub()
+                                                   For Each box As Form In Application.OpenForms.OfType(Of Form)().Where(Function(f) f IsNot downloader).ToList()
+                                                       message = box
+                                                       box.Close()
+                                                   Next
+                                               End Sub
+            AddHandler Application.Idle, closeMessage
+            ' What the download's timer runs a second after Load, called here so that an exception fails the test.
+            GetType(ProductDownloaderForm).GetMethod("_startDownload_Elapsed", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(downloader, {Nothing, Nothing})
+            RemoveHandler Application.Idle, closeMessage
+            Assert.NotNull(message)
+            Assert.False(downloader.Visible)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub GetDomainTakesTheHostOutOfAnAddress()
         Assert.Equal("host.test", ProductDownloaderForm.GetDomain("http://host.test/setup/MSRSetup.exe"))
         Assert.Equal("host.test", ProductDownloaderForm.GetDomain("http://host.test"))
