@@ -582,11 +582,10 @@ Public Class ProductDownloaderForm
         Return String.Empty
     End Function
     Private Function GetDiscFreeSpace(ByVal driveName As String) As Integer
-        Dim caller As String = driveName
         Dim freeBytesAvailableToCaller As ULong
         Dim totalNumberOfBytes As ULong = 0
         Dim totalNumberOfFreeBytes As ULong = 0
-        If SafeNativeMethods.DiskFreeSpace(caller, freeBytesAvailableToCaller, totalNumberOfBytes, totalNumberOfFreeBytes) = 1 Then
+        If SafeNativeMethods.DiskFreeSpace(driveName, freeBytesAvailableToCaller, totalNumberOfBytes, totalNumberOfFreeBytes) = 1 Then
 
             Return Math.Round(freeBytesAvailableToCaller / Math.Pow(1024, 2))
         End If
@@ -610,8 +609,7 @@ Public Class ProductDownloaderForm
             Dim writeDeny As Boolean = False
             Dim isCurrentUserFound As Boolean = False
 
-            Dim currentUserPart1 As String = Environment.UserDomainName & "\"
-            Dim currentUser As String = currentUserPart1 & Environment.UserName
+            Dim currentUser As String = Environment.UserDomainName & "\" & Environment.UserName
             For Each rule As FileSystemAccessRule In accessRules
                 If Not String.Compare(rule.IdentityReference.Value, "Everyone", StringComparison.OrdinalIgnoreCase) = 0 AndAlso _
                         Not String.Compare(rule.IdentityReference.Value, "BUILTIN\Users", StringComparison.OrdinalIgnoreCase) = 0 AndAlso _
